@@ -187,7 +187,7 @@ Public Class Form1
         ElseIf vSelectedOperation = "OP_RandomLogo" Then
             GetSelectedOperation = com.aspsms.webservice.ASPSMSX_Operation.OP_RandomLogo
         ElseIf vSelectedOperation = "OP_InquireDeliveryNotifications" Then
-            GetSelectedOperation = com.aspsms.webservice.ASPSMSX_Operation.OP_Ringtone
+            GetSelectedOperation = com.aspsms.webservice.ASPSMSX_Operation.OP_InquireDeliveryNotifications
         ElseIf vSelectedOperation = "OP_CheckOriginatorAuthorization" Then
             GetSelectedOperation = com.aspsms.webservice.ASPSMSX_Operation.OP_CheckOriginatorAuthorization
         ElseIf vSelectedOperation = "OP_SendOriginatorUnlockCode" Then
