@@ -1,4 +1,3 @@
-Imports System.Reflection
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ' Starts the gateway stand-in once for the tests that call the gateway, on the address that the
@@ -13,7 +12,7 @@ Public Class GatewayFixture
         ' test domain has only once a Main has run in it: running this project's own makes the
         ' client read this project's config, as the program reads its own.
         AppDomain.CurrentDomain.ExecuteAssembly(GetType(GatewayFixture).Assembly.Location)
-        Dim url As New Uri(New com.aspsms.webservice.ASPSMSSOAPWebService().Url)
+        Dim url As New Uri(New ASPSMSSOAPWebService().Url)
         StandIn = New GatewayStandIn.GatewayStandIn(url.GetLeftPart(UriPartial.Authority) & "/", UserKey, Password, 1000)
         StandIn.Start()
     End Sub
@@ -24,6 +23,7 @@ Public Class GatewayCollection
     Implements ICollectionFixture(Of GatewayFixture)
 End Class
 
+' The test project is a program so that GatewayFixture can run this Main.
 Module Program
     Sub Main()
     End Sub
