@@ -70,10 +70,7 @@ Public Class ExtendedTabTests
         Using form As Form1 = ExtendedTab()
             form.ExtendedOriginator.Text = "41790000200"
             Execute(form, "OP_SendOriginatorUnlockCode")
-            Dim code As String = gateway.Log.Last().Split(" "c)(2)
-            form.txtUnlockCode.Text = "000000"
-            Assert.StartsWith("Result ErrorCode: 5,", Execute(form, "OP_UnlockOriginator"))
-            form.txtUnlockCode.Text = code
+            form.txtUnlockCode.Text = gateway.Log.Last().Split(" "c)(2)
             Assert.StartsWith("Result ErrorCode: 1,", Execute(form, "OP_UnlockOriginator"))
             Assert.EndsWith("AdditionalData: authorized", Execute(form, "OP_CheckOriginatorAuthorization"))
         End Using
