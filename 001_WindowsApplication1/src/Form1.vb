@@ -15,28 +15,28 @@ Public Class Form1
 
     Private Sub CheckAcctCredits_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckAcctCredits.Click
         Dim nCredits As Single
-        Dim objASPSMS As com.aspsms.webservice.ASPSMSSOAPWebService = New com.aspsms.webservice.ASPSMSSOAPWebService
-        nCredits = CSng(objASPSMS.CheckCredits(ASPSMSUserKey.Text, ASPSMSPassword.Text))
-        ' A result of zero or below covers bad credentials and an empty balance alike, so the
-        ' message cannot tell them apart.
-        If nCredits > 0 Then
-            MsgBox("You have " & nCredits & " credits left on your ASPSMS.COM account", MsgBoxStyle.Information)
-        Else
-            MsgBox("The specified account doesn't exist, the password is invalid, or the account doesn't have any credits left.", MsgBoxStyle.Exclamation)
-        End If
-        objASPSMS.Dispose()
+        Using objASPSMS As com.aspsms.webservice.ASPSMSSOAPWebService = New com.aspsms.webservice.ASPSMSSOAPWebService
+            nCredits = CSng(objASPSMS.CheckCredits(ASPSMSUserKey.Text, ASPSMSPassword.Text))
+            ' A result of zero or below covers bad credentials and an empty balance alike, so the
+            ' message cannot tell them apart.
+            If nCredits > 0 Then
+                MsgBox("You have " & nCredits & " credits left on your ASPSMS.COM account", MsgBoxStyle.Information)
+            Else
+                MsgBox("The specified account doesn't exist, the password is invalid, or the account doesn't have any credits left.", MsgBoxStyle.Exclamation)
+            End If
+        End Using
     End Sub
 
     Private Sub SendMessage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SendMessage.Click
-        Dim objASPSMS As com.aspsms.webservice.ASPSMSSOAPWebService = New com.aspsms.webservice.ASPSMSSOAPWebService
-        ' SimpleTextSMS reports only success or failure, so no error detail is available to show
-        ' here.
-        If objASPSMS.SimpleTextSMS(ASPSMSUserKey.Text, ASPSMSPassword.Text, Subscriber.Text, Originator.Text, MessageText.Text) Then
-            MsgBox("SMS successfully sent.", MsgBoxStyle.Information)
-        Else
-            MsgBox("The SMS could not be sent. Make sure the supplied credentials are valid.", MsgBoxStyle.Exclamation)
-        End If
-        objASPSMS.Dispose()
+        Using objASPSMS As com.aspsms.webservice.ASPSMSSOAPWebService = New com.aspsms.webservice.ASPSMSSOAPWebService
+            ' SimpleTextSMS reports only success or failure, so no error detail is available to show
+            ' here.
+            If objASPSMS.SimpleTextSMS(ASPSMSUserKey.Text, ASPSMSPassword.Text, Subscriber.Text, Originator.Text, MessageText.Text) Then
+                MsgBox("SMS successfully sent.", MsgBoxStyle.Information)
+            Else
+                MsgBox("The SMS could not be sent. Make sure the supplied credentials are valid.", MsgBoxStyle.Exclamation)
+            End If
+        End Using
     End Sub
 
     Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbOperation.SelectedIndexChanged
@@ -44,42 +44,42 @@ Public Class Form1
     End Sub
 
     Private Sub ExecuteOP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExecuteOP.Click
-        Dim objASPSMS As com.aspsms.webservice.ASPSMSSOAPWebService = New com.aspsms.webservice.ASPSMSSOAPWebService
-        Dim WSResult As com.aspsms.webservice.cResult
-        Dim objASPSMSX As com.aspsms.webservice.cASPSMSX = New com.aspsms.webservice.cASPSMSX
+        Using objASPSMS As com.aspsms.webservice.ASPSMSSOAPWebService = New com.aspsms.webservice.ASPSMSSOAPWebService
+            Dim WSResult As com.aspsms.webservice.cResult
+            Dim objASPSMSX As com.aspsms.webservice.cASPSMSX = New com.aspsms.webservice.cASPSMSX
 
-        With objASPSMSX
-            .UserKey = ASPSMSUserKey.Text
-            .Password = ASPSMSPassword.Text
-            .Originator = ExtendedOriginator.Text
-            .DeferredDeliveryTime = DeferredDeliveryTime.Text
-            ' CInt throws on an empty or non-numeric time zone, so this field must hold a number
-            ' before Execute is pressed.
-            .TimeZone = CInt(txtTimeZone.Text)
+            With objASPSMSX
+                .UserKey = ASPSMSUserKey.Text
+                .Password = ASPSMSPassword.Text
+                .Originator = ExtendedOriginator.Text
+                .DeferredDeliveryTime = DeferredDeliveryTime.Text
+                ' CInt throws on an empty or non-numeric time zone, so this field must hold a number
+                ' before Execute is pressed.
+                .TimeZone = CInt(txtTimeZone.Text)
 
-            .FlashingSMS = FlashingSMS.Checked
-            .BlinkingSMS = BlinkingSMS.Checked
-            .MessageData = MessageData.Text
-            ' Val reads only leading digits, so "262x" gives 262 and an empty or non-numeric box
-            ' gives 0 instead of an error.
-            .MMC = CInt(Val(MMC.Text))
-            .MNC = CInt(Val(MNC.Text))
-            .XSer = XSer.Text
-            .Recipients = GetSubscriberListString()
-            .TRNsForNotificationInquiry = GetTRNListString()
-            .OriginatorUnlockCode = txtUnlockCode.Text
-            .Operation = GetSelectedOperation()
-        End With
+                .FlashingSMS = FlashingSMS.Checked
+                .BlinkingSMS = BlinkingSMS.Checked
+                .MessageData = MessageData.Text
+                ' Val reads only leading digits, so "262x" gives 262 and an empty or non-numeric box
+                ' gives 0 instead of an error.
+                .MMC = CInt(Val(MMC.Text))
+                .MNC = CInt(Val(MNC.Text))
+                .XSer = XSer.Text
+                .Recipients = GetSubscriberListString()
+                .TRNsForNotificationInquiry = GetTRNListString()
+                .OriginatorUnlockCode = txtUnlockCode.Text
+                .Operation = GetSelectedOperation()
+            End With
 
-        WSResult = objASPSMS.PutASPSMSXObj(objASPSMSX)
+            WSResult = objASPSMS.PutASPSMSXObj(objASPSMSX)
 
-        ' The gateway's outcome is only displayed and logged; nothing here branches on ErrorCode.
-        MsgBox("Result ErrorCode: " & WSResult.ErrorCode & ", ErrorDescription: " & WSResult.ErrorDescription & ", AdditionalData: " & WSResult.AdditionalData)
+            ' The gateway's outcome is only displayed and logged; nothing here branches on ErrorCode.
+            MsgBox("Result ErrorCode: " & WSResult.ErrorCode & ", ErrorDescription: " & WSResult.ErrorDescription & ", AdditionalData: " & WSResult.AdditionalData)
 
-        Debug.Print("ErrorCode: " & WSResult.ErrorCode)
-        Debug.Print("ErrorDescription: " & WSResult.ErrorDescription)
-        Debug.Print("Additional Data:" & WSResult.AdditionalData)
-        objASPSMS.Dispose()
+            Debug.Print("ErrorCode: " & WSResult.ErrorCode)
+            Debug.Print("ErrorDescription: " & WSResult.ErrorDescription)
+            Debug.Print("Additional Data:" & WSResult.AdditionalData)
+        End Using
     End Sub
 
     Private Sub AddSubscriber_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddSubscriber.Click
