@@ -1,6 +1,7 @@
 ' A stand-in for the SMS gateway's SOAP web service, not that service. It answers the four calls
-' of the SOAP client in part 002 (document/literal, SOAP 1.1) on a localhost address, for one
-' account held in memory, and prints each request and each message that it would have sent.
+' of the SOAP client in WindowsApplication1comaspsmswebs (document/literal, SOAP 1.1) on a
+' localhost address, for one account held in memory, and prints each request and each message
+' that it would have sent.
 Public Class GatewayStandIn
 
     Private Shared ReadOnly Soap As XNamespace = "http://schemas.xmlsoap.org/soap/envelope/"
