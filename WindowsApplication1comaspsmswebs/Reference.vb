@@ -692,7 +692,6 @@ End Class
  System.ComponentModel.DesignerCategoryAttribute("code"),  _
  System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://webservice.aspsms.com/")>  _
 Public Class cMessageWaitingIndicationSettings
-    Inherits Object
     
     ''' <summary>
     ''' Each private field backs one public property. XmlSerializer reads and writes only the
